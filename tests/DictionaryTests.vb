@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Windows.Forms
 Imports Xunit
 
@@ -41,5 +42,81 @@ Public Class DictionaryTests
         Finally
             form.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub TypingListsTheWordsThatStartWithIt()
+        Dim form = ShowDictionary()
+        Try
+            form.tbPronounce.Text = "old"
+            form.tbThai.Text = "old"
+            form.tbKeyword.Text = "ca"
+            Assert.Equal({"car", "cat"}, form.lbEnglish.Items.Cast(Of String)())
+            Assert.Equal("", form.tbPronounce.Text)
+            Assert.Equal("", form.tbThai.Text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAWordShowsItsTextsAndLoadsItsWave()
+        Dim form = ShowDictionary()
+        Try
+            form.tbKeyword.Text = "ca"
+            form.lbEnglish.SelectedItem = "cat"
+            Assert.Equal("maeo", form.tbPronounce.Text)
+            Assert.Equal("แมว", form.tbThai.Text)
+            Dim wav = File.ReadAllBytes(Path.Combine(Application.StartupPath, "temp.wav"))
+            ' The whole wave and nothing else: "RIFF", then a size that counts the rest of the file.
+            Assert.Equal("RIFF", System.Text.Encoding.ASCII.GetString(wav, 0, 4))
+            Assert.Equal(wav.Length - 8, BitConverter.ToInt32(wav, 4))
+            Assert.Equal(Application.StartupPath & "\temp.wav", form.Player.URL)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmptyingTheBoxOnlyEmptiesTheList()
+        Dim form = ShowDictionary()
+        Try
+            form.tbKeyword.Text = "ca"
+            form.lbEnglish.SelectedItem = "car"
+            form.tbKeyword.Text = ""
+            Assert.Empty(form.lbEnglish.Items)
+            Assert.Equal("rot yon", form.tbPronounce.Text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HeaderAndTailAreFoundOnlyWhereAllTheirBytesMatch()
+        Dim form As New Dictionary()
+        Dim data() As Byte = {0, 1, 2, 3}
+        Assert.True(form.checkHeader(data, {1, 2}, 1))
+        Assert.False(form.checkHeader(data, {1, 3}, 1))
+        Assert.True(form.checkTail(data, {2, 3}, 2))
+        Assert.False(form.checkTail(data, {2, 3}, 1))
+    End Sub
+
+    <Fact>
+    Public Sub DataSetKeepsAnETRowThroughXml()
+        Dim source As New DatabaseDataSet()
+        Dim sound() As Byte = {0, 82, 73, 70, 70, 255}
+        source.ET.AddETRow("cat", "maeo", "แมว", sound, 2, 3)
+        Dim xml As New MemoryStream()
+        source.WriteXml(xml, Data.XmlWriteMode.WriteSchema)
+        xml.Position = 0
+        Dim copy As New DatabaseDataSet()
+        copy.ReadXml(xml)
+        Dim row = copy.ET(0)
+        Assert.Equal("cat", row.Engelsk)
+        Assert.Equal("maeo", row.Udtale)
+        Assert.Equal("แมว", row.Thai)
+        Assert.Equal(sound, row.Lyd)
+        Assert.Equal(2, row.Lyd_UdtaleID)
+        Assert.Equal(3, row.UdtaleID)
     End Sub
 End Class
