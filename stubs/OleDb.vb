@@ -5,6 +5,7 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Friend ReadOnly Connection As Global.Mono.Data.Sqlite.SqliteConnection
+        Friend ReadOnly Commands As New Global.System.Collections.Generic.List(Of Global.Mono.Data.Sqlite.SqliteCommand)
 
         Public Sub New(ByVal connectionString As String)
             Connection = New Global.Mono.Data.Sqlite.SqliteConnection(connectionString)
@@ -14,7 +15,9 @@ Namespace Global.System.Data.OleDb
             Connection.Open()
         End Sub
 
+        ' SQLite keeps the file open while a command made on it lives, so Close ends those first.
         Public Sub Close()
+            Commands.ForEach(Sub(command) command.Dispose())
             Connection.Close()
         End Sub
     End Class
@@ -34,6 +37,7 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal sql As String, ByVal connection As OleDbConnection)
             Command = New Global.Mono.Data.Sqlite.SqliteCommand(sql, connection.Connection)
+            connection.Commands.Add(Command)
         End Sub
 
         Public Function ExecuteReader(Optional ByVal behavior As CommandBehavior = CommandBehavior.Default) As OleDbDataReader
