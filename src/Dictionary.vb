@@ -105,7 +105,7 @@ Public Class Dictionary
                 'Copy actual WAV from wrapper wav and write to stream
                 Dim streamPos As Integer = r_postion - l_position
                 Dim newAudioDataPos As Integer = 0
-                Dim fileStream As FileStream
+                Dim fileStream As FileStream = Nothing
                 Dim wavBR As BinaryWriter
                 ' ReDim takes an upper bound, so with l_position 10 and r_postion 49 streamPos is
                 ' 39 and the array has 40 slots, exactly the indices 10 through 49 copied below.
@@ -126,13 +126,18 @@ Public Class Dictionary
                     ' bytes written through fileStream.
                     wavBR.Close() 'Clean up
                 Catch ex As Exception
+                    If fileStream IsNot Nothing Then fileStream.Close()
                     MsgBox("Failed to create temperoary files, check if there is enough space in the drive and try again.", MsgBoxStyle.Critical, "Talking Dictionary")
+                    reader.Close()
+                    connection.Close()
                     Exit Sub
                 End Try
 
             End While
         Catch ex As Exception
             MsgBox("Data conversion failed", MsgBoxStyle.Critical, "Talking Dictionary")
+            reader.Close()
+            connection.Close()
             Exit Sub
         End Try
         reader.Close() 'Clean up
